@@ -1,0 +1,55 @@
+Partial Class frmRegTweakage
+    Inherits System.Windows.Forms.Form
+
+    Public WithEvents chkAddMsConfigToRightClickOfMYComputer As System.Windows.Forms.CheckBox
+    Public WithEvents chkAddSoundAndAudioDevicesToRightClickOfMYComputer As System.Windows.Forms.CheckBox
+    Public WithEvents chkAddInternetPropertiesToRightClickOfMYComputer As System.Windows.Forms.CheckBox
+    Public WithEvents chkAddWindowsFirewallToRightClickOfMYComputer As System.Windows.Forms.CheckBox
+    Public WithEvents chkAddWindowsSecurityCenterToRightClickOfMYComputer As System.Windows.Forms.CheckBox
+    Public WithEvents frmWindowsExplorer2 As System.Windows.Forms.GroupBox
+    Public WithEvents frmContextMenus As System.Windows.Forms.GroupBox
+    Public WithEvents frmWindowsExplorer As System.Windows.Forms.GroupBox
+    Public WithEvents frmMyComputer As System.Windows.Forms.GroupBox
+    Public WithEvents frmFile As System.Windows.Forms.GroupBox
+    Public WithEvents frmServicePack2 As System.Windows.Forms.GroupBox
+    Public WithEvents frmApplications As System.Windows.Forms.GroupBox
+    Friend WithEvents frmApplications2 As System.Windows.Forms.GroupBox
+    Friend WithEvents imgHelpDisableTelephonyService As System.Windows.Forms.PictureBox
+    Friend WithEvents imgHelpDisableWirelessZeroConfigurationService As System.Windows.Forms.PictureBox
+    Friend WithEvents imgHelpDisableTCPIPNetBIOSHelperService As System.Windows.Forms.PictureBox
+    Friend WithEvents imgHelpDisableRemoteDesktopHelpSessionManagerService As System.Windows.Forms.PictureBox
+    Friend WithEvents imgHelpDisableRoutingAndRemoteAccessService As System.Windows.Forms.PictureBox
+    Friend WithEvents imgHelpDisableClipBookService As System.Windows.Forms.PictureBox
+    Friend WithEvents imgHelpDisableIndexingService As System.Windows.Forms.PictureBox
+    Friend WithEvents imgHelpDisableRemoteRegistryService As System.Windows.Forms.PictureBox
+    Friend WithEvents imgHelpDisableUniversalPlugnPlayService As System.Windows.Forms.PictureBox
+    Friend WithEvents imgHelpDisableWindowsTimeService As System.Windows.Forms.PictureBox
+    Friend WithEvents KeyboardCombo As System.Windows.Forms.ComboBox
+    Friend WithEvents L2CacheCombo As System.Windows.Forms.ComboBox
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Public WithEvents chkEnableCPUL2Cache As System.Windows.Forms.CheckBox
+    Public WithEvents chkSetKeyboardLayout As System.Windows.Forms.CheckBox
+    Public WithEvents chkDisableGroupingOfSimilarTaskbarButtons As System.Windows.Forms.CheckBox
+    Public WithEvents chkEnableDVDSupportInWMP As System.Windows.Forms.CheckBox
+    Public WithEvents chkDisableCodecDownloadsInWMP As System.Windows.Forms.CheckBox
+    Public WithEvents chkDisableHibernation As System.Windows.Forms.CheckBox
+    Public WithEvents chkAutoLogonToAccount As System.Windows.Forms.CheckBox
+    Public WithEvents chkSetHowLongHistoryIsStored As System.Windows.Forms.CheckBox
+    Public WithEvents chkRemoveSignUpWithPassportWizard As System.Windows.Forms.CheckBox
+    Public WithEvents chkRemoveGOButtonInAddressBar As System.Windows.Forms.CheckBox
+    Public WithEvents chkIncreaseRemoteProcedureCallRPCPacketSize As System.Windows.Forms.CheckBox
+    Public WithEvents chkSetTheInternetExplorerHomePage As System.Windows.Forms.CheckBox
+    Public WithEvents chkSetTheInternetExplorerWindowTitle As System.Windows.Forms.CheckBox
+    Public WithEvents chkDisableSearchingWindowsUpdateForDrivers As System.Windows.Forms.CheckBox
+    Public WithEvents chkEnableOpeningOfnfoFilesInNotepad As System.Windows.Forms.CheckBox
+    Public WithEvents chkDisableQualityOfServiceQoS As System.Windows.Forms.CheckBox
+    Public WithEvents chkEnableFasterWebPageLoading As System.Windows.Forms.CheckBox
+    Friend WithEvents PictureBox2 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox3 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox4 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox5 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox6 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox7 As System.Windows.Forms.PictureBox
+End Class
