@@ -374,11 +374,10 @@ Partial Friend Class frmRegTweakage
     End Sub
 
     ''' <summary>
-    ''' chkDisableAllAccessToControlPanel is also in imgSecurityCheckHKLM_Click, so either
-    ''' security hive button checks it.
+    ''' Checks the six security boxes filed under HKCU. chkDisableAllAccessToControlPanel is filed
+    ''' under HKLM, so only imgSecurityCheckHKLM_Click checks it.
     ''' </summary>
     Private Sub imgSecurityCheckHKCU_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgSecurityCheckHKCU.Click
-        chkDisableAllAccessToControlPanel.CheckState = System.Windows.Forms.CheckState.Checked
         chkDisableFolderOptions.CheckState = System.Windows.Forms.CheckState.Checked
         chkDisableInternetOptionsFromToolsMenu.CheckState = System.Windows.Forms.CheckState.Checked
         chkHideScreensaverSettings.CheckState = System.Windows.Forms.CheckState.Checked

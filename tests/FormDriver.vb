@@ -1,5 +1,5 @@
 ' Drives the form as a user does: shows it, clicks controls through their own Click event and
-' answers the modal dialogs that a click opens.
+' answers the modal windows that a click opens.
 Imports System.Reflection
 
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
@@ -20,32 +20,34 @@ Friend Module FormDriver
     End Sub
 
     ''' <summary>
-    ''' Clicks target while a timer answers the first modal window it opens: with a file name the
-    ''' file box gets that name and the named button is pressed. Returns the texts of the labels
-    ''' the window showed, so a message box can be read.
+    ''' Clicks target while a timer answers the modal windows it opens, one answer a window, in
+    ''' order. An answer is the text of the button to press, or "button|file name" to type that
+    ''' name into the file box first. Returns the texts the windows hold, so a message can be read.
     ''' </summary>
-    Function ClickAndAnswer(ByVal target As Control, ByVal buttonText As String, Optional ByVal fileName As String = Nothing) As String
-        Dim shown As String = Nothing
+    Function ClickAndAnswer(ByVal target As Control, ByVal ParamArray answers() As String) As String
+        Dim shown As New List(Of String)
+        Dim answered As New List(Of Form)
         Dim timer As New Timer With {.Interval = 200}
         AddHandler timer.Tick,
             Sub()
                 For Each window As Form In Application.OpenForms.Cast(Of Form)().ToArray()
-                    If Not window.Modal Then Continue For
-                    timer.Stop()
+                    If Not window.Modal OrElse answered.Contains(window) Then Continue For
+                    answered.Add(window)
+                    If answered.Count = answers.Length Then timer.Stop()
+                    Dim answer = answers(answered.Count - 1).Split("|"c)
                     Dim controls = AllControls(window)
-                    shown = String.Join(" ", controls.Where(Function(c) TypeOf c Is Label OrElse TypeOf c Is Button).Select(Function(c) c.Text))
-                    If fileName IsNot Nothing Then
-                        controls.OfType(Of ComboBox)().First(Function(c) c.Visible AndAlso c.DropDownStyle <> ComboBoxStyle.DropDownList).Text = fileName
+                    shown.AddRange(window.GetType().GetFields(BindingFlags.Instance Or BindingFlags.NonPublic).Where(Function(f) f.FieldType Is GetType(String)).Select(Function(f) CStr(f.GetValue(window))))
+                    If answer.Length > 1 Then
+                        controls.OfType(Of ComboBox)().First(Function(c) c.Visible AndAlso c.DropDownStyle <> ComboBoxStyle.DropDownList).Text = answer(1)
                     End If
-                    Dim button = controls.OfType(Of Button)().FirstOrDefault(Function(b) b.Text.Replace("&", "") = buttonText)
-                    If button IsNot Nothing Then button.PerformClick() Else window.Close()
+                    controls.OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = answer(0)).PerformClick()
                     Exit For
                 Next
             End Sub
         timer.Start()
         Click(target)
         timer.Dispose()
-        Return shown
+        Return String.Join(" ", shown)
     End Function
 
     Function AllControls(ByVal parent As Control) As List(Of Control)

@@ -8,7 +8,7 @@ Public Class StartTests
         AddHandler timer.Tick,
             Sub()
                 timer.Stop()
-                form = Application.OpenForms.OfType(Of frmRegTweakage)().First()
+                form = Application.OpenForms.OfType(Of frmRegTweakage)().Last()
                 visiblePages = Pages(form).Where(Function(p) p.Visible).Select(Function(p) p.Name).ToArray()
                 form.Close()
             End Sub
