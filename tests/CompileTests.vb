@@ -1,3 +1,5 @@
+Imports System.IO
+
 Public Class CompileTests
 
     Private Shared Function Compile(ByVal form As frmRegTweakage) As String
@@ -28,10 +30,8 @@ Public Class CompileTests
             {"(HKLM)", "HKEY_LOCAL_MACHINE\"}, {"(HKCU)", "HKEY_CURRENT_USER\"}, {"(HKCR)", "HKEY_CLASSES_ROOT\"}, {"(HKU)", "HKEY_USERS\"}}
         Dim form = OpenForm()
         Dim emptyFile = Compile(form)
-        Dim pagesDone = {form.frmServicePack2, form.frmServices, form.frmServices2, form.frmInternetExplorer, form.frmInternetExplorer2,
-                         form.frmNetworking, form.frmMultimedia, form.frmLogon, form.frmStartupShutdown}
         Dim seen As New HashSet(Of String)
-        For Each box In pagesDone.SelectMany(Function(p) TweakBoxes(p))
+        For Each box In Pages(form).SelectMany(Function(p) TweakBoxes(p))
             box.Checked = True
             Dim written = Compile(form).Substring(emptyFile.Length)
             box.Checked = False
@@ -41,17 +41,55 @@ Public Class CompileTests
             Assert.All(keys, Sub(k) Assert.StartsWith(hive, k.TrimStart("["c, "-"c)))
             Assert.True(seen.Add(written), box.Name & " writes the same as another tweak")
         Next
-        Assert.Equal(110, seen.Count)
+        Assert.Equal(227, seen.Count)
         form.Close()
     End Sub
 
     <Fact>
-    Public Sub HistoryDaysAreWrittenAsTheirNumber()
+    Public Sub SecondHalfWritesItsHeaderAndTheSelectedValue()
         Dim form = OpenForm()
-        form.chkSetHowLongHistoryIsStored.Checked = True
-        For days = 0 To 5
-            form.Combo1.Text = form.Combo1.Items(days).ToString()
-            Assert.Contains("""DaysToKeep""=dword:0000000" & days & vbCrLf, Compile(form))
+        form.chkEnableCategorisedHeaderInCompileTweaksDesktop.Checked = True
+        form.chkShowWindowsVersionOnDesktop.Checked = True
+        form.chkEnableCPUL2Cache.Checked = True
+        form.L2CacheCombo.Text = "512KB"
+        Assert.Equal("Windows Registry Editor Version 5.00" & vbCrLf & vbCrLf &
+            "[HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Control\Session Manager\Memory Management]" & vbCrLf & """SecondLevelDataCache""=dword:00000200" & vbCrLf & vbCrLf &
+            "; Desktop" & vbCrLf & vbCrLf &
+            "[HKEY_CURRENT_USER\Control Panel\Desktop]" & vbCrLf & """PaintDesktopVersion""=dword:00000001" & vbCrLf & vbCrLf, Compile(form))
+        form.Close()
+    End Sub
+
+    <Fact>
+    Public Sub SelectedValuesAreWrittenByTheirRules()
+        Dim form = OpenForm()
+        Dim rules As New List(Of Tuple(Of CheckBox, ComboBox, String())) From {
+            Tuple.Create(form.chkSetHowLongHistoryIsStored, form.Combo1, {"""DaysToKeep""=dword:00000000", """DaysToKeep""=dword:00000001", """DaysToKeep""=dword:00000002", """DaysToKeep""=dword:00000003", """DaysToKeep""=dword:00000004", """DaysToKeep""=dword:00000005"}),
+            Tuple.Create(form.chkSetSpaceRecycleBinUses, form.Combo2, Enumerable.Range(1, 10).Select(Function(n) """Percent""=dword:" & Hex(n).PadLeft(8, "0"c)).ToArray()),
+            Tuple.Create(form.chkSetPowerScheme, form.PowerComboBox, Enumerable.Range(0, 6).Select(Function(n) """CurrentPowerPolicy""=""" & n & """").ToArray()),
+            Tuple.Create(form.chkSetKeyboardLayout, form.KeyboardCombo, {"""1""=""00000409""", """1""=""00000809""", """1""=""00001809""", """1""=""00001009"""}),
+            Tuple.Create(form.chkEnableCPUL2Cache, form.L2CacheCombo, {"""SecondLevelDataCache""=dword:00000100", """SecondLevelDataCache""=dword:00000200", """SecondLevelDataCache""=dword:00000400"})}
+        For Each rule In rules
+            rule.Item1.Checked = True
+            Assert.Equal(rule.Item3.Length, rule.Item2.Items.Count)
+            For i = 0 To rule.Item3.Length - 1
+                rule.Item2.Text = rule.Item2.Items(i).ToString()
+                Assert.Contains(rule.Item3(i) & vbCrLf, Compile(form))
+            Next
+            rule.Item1.Checked = False
+        Next
+        form.Close()
+    End Sub
+
+    <Fact>
+    Public Sub SaveWritesTheCompiledTextToThePickedFile()
+        Dim form = OpenForm()
+        form.chkDisableRightClick.Checked = True
+        Dim text = Compile(form)
+        For Each extension In {".reg", ".inf"}
+            Dim regFile = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString() & extension)
+            ClickAndAnswer(form.imgSaveRegFile, "Save|" & regFile)
+            Assert.Equal(text & vbCrLf, File.ReadAllText(regFile))
+            File.Delete(regFile)
         Next
         form.Close()
     End Sub
