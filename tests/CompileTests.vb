@@ -1,5 +1,3 @@
-Imports System.IO
-
 Public Class CompileTests
 
     Private Shared Function Compile(ByVal form As frmRegTweakage) As String
@@ -15,7 +13,7 @@ Public Class CompileTests
         form.chkSetTheInternetExplorerWindowTitle.Checked = True
         form.txtIEWindowTitle.Text = "My Browser"
         Dim text = Compile(form)
-        Assert.Equal(New String() {"frmFile"}, Pages(form).Where(Function(p) p.Visible).Select(Function(p) p.Name).ToArray())
+        Assert.Equal(New String() {"frmFile"}, VisiblePages(form))
         Assert.True(form.imgSaveRegFile.Visible)
         Assert.Equal("Windows Registry Editor Version 5.00" & vbCrLf & vbCrLf &
             "; Service Pack 2" & vbCrLf & vbCrLf &

@@ -1,6 +1,5 @@
 ' Drives the form as a user does: shows it, clicks controls through their own Click event and
 ' answers the modal windows that a click opens.
-Imports System.Reflection
 
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
@@ -66,6 +65,10 @@ Friend Module FormDriver
 
     Function Pages(ByVal form As frmRegTweakage) As List(Of GroupBox)
         Return form.Controls.OfType(Of GroupBox)().ToList()
+    End Function
+
+    Function VisiblePages(ByVal form As frmRegTweakage) As String()
+        Return Pages(form).Where(Function(p) p.Visible).Select(Function(p) p.Name).ToArray()
     End Function
 
 End Module

@@ -17,7 +17,7 @@ Public Class PageTests
             {form.imgDesktop, form.frmDesktop}, {form.imgSecurity, form.frmSecurity}, {form.imgLogo, form.frmMain}}
         For Each pair In buttons
             Click(pair.Key)
-            Assert.Equal(New String() {pair.Value.Name}, Pages(form).Where(Function(p) p.Visible).Select(Function(p) p.Name).ToArray())
+            Assert.Equal(New String() {pair.Value.Name}, VisiblePages(form))
         Next
         form.Close()
     End Sub

@@ -1,5 +1,3 @@
-Imports System.IO
-
 Public Class SettingsTests
 
     Private Shared Function Fields(ByVal form As frmRegTweakage) As List(Of Control)

@@ -3,20 +3,20 @@ Public Class StartTests
     <Fact>
     Public Sub MainOpensTheMainPageWithItsTextsAndTheServiceTips()
         Dim form As frmRegTweakage = Nothing
-        Dim visiblePages As String() = Nothing
+        Dim shownPages As String() = Nothing
         Dim timer As New Timer With {.Interval = 300}
         AddHandler timer.Tick,
             Sub()
                 timer.Stop()
                 form = Application.OpenForms.OfType(Of frmRegTweakage)().Last()
-                visiblePages = Pages(form).Where(Function(p) p.Visible).Select(Function(p) p.Name).ToArray()
+                shownPages = VisiblePages(form)
                 form.Close()
             End Sub
         timer.Start()
         frmRegTweakage.Main()
         timer.Dispose()
 
-        Assert.Equal(New String() {"frmMain"}, visiblePages)
+        Assert.Equal(New String() {"frmMain"}, shownPages)
         Assert.StartsWith("The Registry is a database", form.txtWhatIsTheRegistry.Text)
         Assert.StartsWith("- Beta v0.3 - 14/04/05" & vbCrLf, form.txtChangeLog.Text)
         For Each box In TweakBoxes(form.frmServices).Concat(TweakBoxes(form.frmServices2))
