@@ -219,7 +219,7 @@ Partial Friend Class frmRegTweakage
         '*
         '* ToolTip1
         '*
-        ToolTip1.AutomaticDelay = 10000000
+        ToolTip1.AutoPopDelay = 10000000
         ToolTip1.ShowAlways = True
         '*
         '* Label6

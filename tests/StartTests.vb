@@ -22,6 +22,8 @@ Public Class StartTests
         For Each box In TweakBoxes(form.frmServices).Concat(TweakBoxes(form.frmServices2))
             Assert.False(String.IsNullOrEmpty(form.ToolTip1.GetToolTip(box)), box.Name)
         Next
+        Assert.InRange(form.ToolTip1.InitialDelay, 0, 1000)
+        Assert.InRange(form.ToolTip1.ReshowDelay, 0, 1000)
     End Sub
 
 End Class
