@@ -67,6 +67,11 @@ Friend Module FormDriver
         Return form.Controls.OfType(Of GroupBox)().ToList()
     End Function
 
+    ''' <summary>The entry fields of the tweak pages; the texts of the main and file pages left out.</summary>
+    Function EntryFields(ByVal form As frmRegTweakage) As List(Of TextBox)
+        Return Pages(form).Where(Function(p) p IsNot form.frmMain AndAlso p IsNot form.frmFile).SelectMany(Function(p) p.Controls.OfType(Of TextBox)()).ToList()
+    End Function
+
     Function VisiblePages(ByVal form As frmRegTweakage) As String()
         Return Pages(form).Where(Function(p) p.Visible).Select(Function(p) p.Name).ToArray()
     End Function

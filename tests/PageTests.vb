@@ -60,7 +60,7 @@ Public Class PageTests
     <Fact>
     Public Sub ClickingAnEntryFieldClearsItsPrompt()
         Dim form = OpenForm()
-        Dim fields = Pages(form).Where(Function(p) p IsNot form.frmMain AndAlso p IsNot form.frmFile).SelectMany(Function(p) p.Controls.OfType(Of TextBox)()).ToList()
+        Dim fields = EntryFields(form)
         Assert.Equal(20, fields.Count)
         For Each field In fields
             Click(field)

@@ -1,9 +1,8 @@
 Public Class SettingsTests
 
     Private Shared Function Fields(ByVal form As frmRegTweakage) As List(Of Control)
-        Return AllControls(form).Where(Function(c) TypeOf c Is CheckBox OrElse
-            (TypeOf c Is TextBox AndAlso TypeOf c.Parent Is GroupBox AndAlso c.Parent IsNot form.frmMain AndAlso c.Parent IsNot form.frmFile) OrElse
-            TypeOf c Is ComboBox).ToList()
+        Dim entries = EntryFields(form)
+        Return AllControls(form).Where(Function(c) TypeOf c Is CheckBox OrElse (TypeOf c Is TextBox AndAlso entries.Contains(c)) OrElse TypeOf c Is ComboBox).ToList()
     End Function
 
     Private Shared Function State(ByVal form As frmRegTweakage) As String()
