@@ -394,10 +394,10 @@ Partial Friend Class frmRegTweakage
 		' Each filter entry is a description and a pattern separated by "|". The .reg entry comes
 		' first, so it is the default type, because FilterIndex starts at 1.
 		SaveFileDialog1.Filter = "Registry Files (*.reg)|*.reg|Inf Files (*inf)|*.inf"
-		SaveFileDialog1.InitialDirectory = Application.ExecutablePath
-		' The dialog's result is not read, so the file name test below is the only check before
-		' writing.
-		SaveFileDialog1.ShowDialog()
+		SaveFileDialog1.InitialDirectory = Application.StartupPath
+		' Cancelling the dialog returns before any file is opened, even when the dialog still holds
+		' the name of an earlier save.
+		If SaveFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
 		' An empty name means no file was chosen. Returning here means no file is created or
 		' touched.
 		If SaveFileDialog1.FileName = "" Then Exit Sub

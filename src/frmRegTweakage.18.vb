@@ -17,18 +17,21 @@ Partial Friend Class frmRegTweakage
         ' Any runtime error from here on jumps to Oops and is never rethrown. That includes a
         ' missing file, a failed open and a short read.
         On Error GoTo Oops
+        ' Kept here so that Oops can close a file that a failed read leaves open.
+        Dim fs As FileStream
         ' Only files with the .rt03 extension are listed by default.
         OpenFileDialog1.Filter = "Registry Tweakage BETA 0.3 File (*.rt03)|*.rt03"
-        OpenFileDialog1.InitialDirectory = Application.ExecutablePath
-        OpenFileDialog1.ShowDialog()
+        OpenFileDialog1.InitialDirectory = Application.StartupPath
+        ' Cancelling the dialog returns before any file is read, even when the dialog still holds
+        ' the name of an earlier load.
+        If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
 
-        ' Only an empty FileName skips the load. The value returned by ShowDialog is not
-        ' consulted.
+        ' An empty FileName skips the load.
         If OpenFileDialog1.FileName <> "" Then
             Dim bw As BinaryReader
-            ' FileMode.Open raises an error when the file does not exist. This constructor also
-            ' asks for read and write access, so a read-only file ends in the Oops handler too.
-            Dim fs As New FileStream(OpenFileDialog1.FileName, FileMode.Open)
+            ' FileMode.Open raises an error when the file does not exist. Only read access is asked
+            ' for, so a read-only file loads too.
+            fs = New FileStream(OpenFileDialog1.FileName, FileMode.Open, FileAccess.Read)
             bw = New BinaryReader(fs)
 
             ' Each checkbox takes one character from Read, which returns an Integer that converts
@@ -144,12 +147,11 @@ Partial Friend Class frmRegTweakage
             chkShowAdministratorOnTheWelcomeScreen.Checked = bw.Read
             chkHideWelcomeScreen.Checked = bw.Read
             chkAutoLogonToAccount.Checked = bw.Read
-            ' Username and password are two plain strings back to back. Swapping these reads would
+            ' Username and password are two strings back to back. Swapping these reads would
             ' exchange the values without any error.
             txtUsername.Text = bw.ReadString
-            ' The password is stored and read as a plain length-prefixed string, the same as every
-            ' other text field.
-            txtPassword.Text = bw.ReadString
+            ' The password is stored encrypted for the current user; see UnprotectPassword.
+            txtPassword.Text = UnprotectPassword(bw.ReadString)
             chkDisableFastUserSwitching.Checked = bw.Read
             chkDisableUnreadMailMessageAtWelcomeScreen.Checked = bw.Read
             chkSetCustomLogonBox.Checked = bw.Read
@@ -322,6 +324,7 @@ Partial Friend Class frmRegTweakage
         Exit Sub
 Oops:
         '----error handler
+        If fs IsNot Nothing Then fs.Close()
         MsgBox("Invalid File", MsgBoxStyle.Critical, "Error")
         ' Controls assigned before the failing read already hold values from the file by the time
         ' ClearAll runs.

@@ -14,7 +14,7 @@ Partial Friend Class frmRegTweakage
         ' The filter makes the dialog offer only the .rt03 extension, and a name typed without an
         ' extension gets .rt03 added to it.
         SaveFileDialog2.Filter = "Registry Tweakage BETA 0.3 File (*.rt03)|*.rt03"
-        SaveFileDialog2.InitialDirectory = Application.ExecutablePath
+        SaveFileDialog2.InitialDirectory = Application.StartupPath
         ' Cancelling the dialog returns before any stream is opened, so an existing file is never
         ' touched.
         If SaveFileDialog2.ShowDialog() <> DialogResult.OK Then
@@ -163,7 +163,7 @@ Partial Friend Class frmRegTweakage
         ' The name and the text that follows are written whatever the state of
         ' chkAutoLogonToAccount, so the layout never depends on checkbox state.
         bw.Write(txtUsername.Text) '103
-        bw.Write(txtPassword.Text) '104
+        bw.Write(ProtectPassword(txtPassword.Text)) '104
         bw.Write(chkDisableFastUserSwitching.Checked) '105
         bw.Write(chkDisableUnreadMailMessageAtWelcomeScreen.Checked) '106
         bw.Write(chkSetCustomLogonBox.Checked) '107
@@ -348,6 +348,28 @@ Partial Friend Class frmRegTweakage
         fs.Close()
 
 	End Sub
+
+    ''' <summary>
+    ''' The auto-logon password as the settings file keeps it: encrypted for the current Windows
+    ''' user and written as Base64, so that reading the file does not give it away.
+    ''' </summary>
+    Private Shared Function ProtectPassword(ByVal password As String) As String
+        Return Convert.ToBase64String(System.Security.Cryptography.ProtectedData.Protect(System.Text.Encoding.UTF8.GetBytes(password), Nothing, System.Security.Cryptography.DataProtectionScope.CurrentUser))
+    End Function
+
+    ''' <summary>
+    ''' The password that ProtectPassword kept. A file saved before passwords were encrypted holds
+    ''' the password as it was typed, which does not decrypt, so that text is taken as it stands.
+    ''' </summary>
+    Private Shared Function UnprotectPassword(ByVal stored As String) As String
+        Try
+            Return System.Text.Encoding.UTF8.GetString(System.Security.Cryptography.ProtectedData.Unprotect(Convert.FromBase64String(stored), Nothing, System.Security.Cryptography.DataProtectionScope.CurrentUser))
+        Catch ex As FormatException
+            Return stored
+        Catch ex As System.Security.Cryptography.CryptographicException
+            Return stored
+        End Try
+    End Function
 	
     ''' <summary>
     ''' Hides every option panel, the frmFile and frmMain panels, and the imgSaveRegFile image. A

@@ -79,16 +79,21 @@ Public Class CompileTests
     End Sub
 
     <Fact>
-    Public Sub SaveWritesTheCompiledTextToThePickedFile()
+    Public Sub SaveWritesTheCompiledTextToThePickedFileAndACancelledSaveWritesNothing()
         Dim form = OpenForm()
         form.chkDisableRightClick.Checked = True
         Dim text = Compile(form)
+        Dim saved As New List(Of String)
         For Each extension In {".reg", ".inf"}
-            Dim regFile = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString() & extension)
-            ClickAndAnswer(form.imgSaveRegFile, "Save|" & regFile)
-            Assert.Equal(text & vbCrLf, File.ReadAllText(regFile))
-            File.Delete(regFile)
+            saved.Add(Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString() & extension))
+            ClickAndAnswer(form.imgSaveRegFile, "Save|" & saved.Last())
+            Assert.Equal(text & vbCrLf, File.ReadAllText(saved.Last()))
         Next
+        form.chkDisableFolderOptions.Checked = True
+        Compile(form)
+        ClickAndAnswer(form.imgSaveRegFile, "Cancel")
+        Assert.Equal(text & vbCrLf, File.ReadAllText(saved.Last()))
+        saved.ForEach(AddressOf File.Delete)
         form.Close()
     End Sub
 

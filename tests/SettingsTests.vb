@@ -10,7 +10,7 @@ Public Class SettingsTests
     End Function
 
     <Fact>
-    Public Sub SavedProfileLoadsBackFieldForFieldAndACancelledSaveWritesNothing()
+    Public Sub SavedProfileLoadsBackFieldForFieldWithThePasswordHiddenAndACancelledSaveOrLoadChangesNothing()
         Dim profile = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString() & ".rt03")
         Dim saver = OpenForm()
         Dim i = 0
@@ -24,8 +24,9 @@ Public Class SettingsTests
                 field.Text = "Entry " & i & " é"
             End If
         Next
+        saver.txtPassword.Text = "Password of the account"
         ClickAndAnswer(saver.imgSaveSettings, "Save|" & profile)
-        Assert.True(File.Exists(profile))
+        Assert.DoesNotContain(saver.txtPassword.Text, File.ReadAllText(profile))
 
         Dim loader = OpenForm()
         For Each pair In Fields(saver).Zip(Fields(loader), Function(a, b) New With {a, b})
@@ -38,6 +39,10 @@ Public Class SettingsTests
         Assert.Empty(State(saver).Intersect(State(loader)))
         ClickAndAnswer(loader.imgLoadSettings, "Open|" & profile)
         Assert.Equal(State(saver), State(loader))
+        loader.chkDisableRightClick.Checked = Not loader.chkDisableRightClick.Checked
+        Dim changed = State(loader)
+        ClickAndAnswer(loader.imgLoadSettings, "Cancel")
+        Assert.Equal(changed, State(loader))
 
         Dim cancelled = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString() & ".rt03")
         ClickAndAnswer(saver.imgSaveSettings, "Cancel|" & cancelled)
