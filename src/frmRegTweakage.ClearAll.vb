@@ -100,7 +100,7 @@ Partial Friend Class frmRegTweakage
         chkLockDefaultBrowser.Checked = False
 
         'Networking
-        chkchkEnableCategorisedHeaderInCompileTweaksNetworking.Checked = False
+        chkEnableCategorisedHeaderInCompileTweaksNetworking.Checked = False
         chkRemoveSignUpWithPassportWizard.Checked = False
         chkStoreMoreDNSEntries.Checked = False
         chkMaximizeNumberOfSimultaneousConnections.Checked = False
@@ -156,7 +156,7 @@ Partial Friend Class frmRegTweakage
         chkDisableAnyDVDFromStartup.Checked = False
 
         'Explorer
-        chkchkEnableCategorisedHeaderInCompileTweaksExplorer.Checked = False
+        chkEnableCategorisedHeaderInCompileTweaksExplorer.Checked = False
         ' The hide and show options for protected system files are opposites, and both are cleared
         ' here. After a clear, neither choice is selected, so neither state is requested.
         chkHideProtectedSystemFiles.Checked = False

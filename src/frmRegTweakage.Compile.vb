@@ -112,7 +112,7 @@ Partial Friend Class frmRegTweakage
 		If chkLockDefaultBrowser.Checked Then RegFile &= Tweak("[HKEY_CURRENT_USER\Software\Microsoft\Internet Explorer\Main]", """Check_Associations""=""yes""", "", "[HKEY_CURRENT_USER\Software\Policies\Microsoft\Internet Explorer\Control Panel]", """Check_If_Default""=dword:00000001")
 		
 		'Networking
-		If chkchkEnableCategorisedHeaderInCompileTweaksNetworking.Checked Then RegFile &= Tweak("; Networking")
+		If chkEnableCategorisedHeaderInCompileTweaksNetworking.Checked Then RegFile &= Tweak("; Networking")
 		If chkRemoveSignUpWithPassportWizard.Checked Then RegFile &= Tweak("[HKEY_CURRENT_USER\Software\Microsoft\MessengerService]", """PassportBalloon""=hex:0a,00,00,00")
 		If chkStoreMoreDNSEntries.Checked Then RegFile &= Tweak("[HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\Dnscache\Parameters]", """CacheHashTableBucketSize""=dword:00000001", """CacheHashTableSize""=dword:00000180", """MaxCacheEntryTtlLimit""=dword:0000fa00", """MaxSOACacheEntryTtlLimit""=dword:0000012d")
 		If chkMaximizeNumberOfSimultaneousConnections.Checked Then RegFile &= Tweak("[HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Internet Settings]", """MaxConnectionsPerServer""=dword:00000010", """MaxConnectionsPer1_0Server""=dword:00000010")
@@ -164,7 +164,7 @@ Partial Friend Class frmRegTweakage
 		If chkDisableAnyDVDFromStartup.Checked Then RegFile &= Tweak("[HKEY_LOCAL_MACHINE\SOFTWARE\Microsoft\Windows\CurrentVersion\Run]", """AnyDVD""=-")
 		
 		'Windows Explorer
-		If chkchkEnableCategorisedHeaderInCompileTweaksExplorer.Checked Then RegFile &= Tweak("; Windows Explorer")
+		If chkEnableCategorisedHeaderInCompileTweaksExplorer.Checked Then RegFile &= Tweak("; Windows Explorer")
 		If chkHideProtectedSystemFiles.Checked Then RegFile &= Tweak("[HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Explorer\Advanced]", """ShowSuperHidden""=dword:00000000")
 		If chkShowProtectedSystemFiles.Checked Then RegFile &= Tweak("[HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Explorer\Advanced]", """ShowSuperHidden""=dword:00000001")
 		If chkShowFileExtensions.Checked Then RegFile &= Tweak("[HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Explorer\Advanced]", """HideFileExt""=dword:00000000")

@@ -42,11 +42,11 @@ Partial Class frmRegTweakage
     Public WithEvents chkRemoveFrequentlyAccessedProgramsListFromStartMenu As System.Windows.Forms.CheckBox
     Public WithEvents chkLockTheTaskBar As System.Windows.Forms.CheckBox
     Public WithEvents chkEnableCategorisedHeaderInCompileTweaksDesktop As System.Windows.Forms.CheckBox
-    Public WithEvents chkDesktopUnCheckAll As System.Windows.Forms.PictureBox
-    Public WithEvents chkDesktopCheckAll As System.Windows.Forms.PictureBox
-    Public WithEvents chkDesktopCheckHKLM As System.Windows.Forms.PictureBox
-    Public WithEvents chkDesktopCheckHKCU As System.Windows.Forms.PictureBox
-    Public WithEvents chkDesktopCheckHKCR As System.Windows.Forms.PictureBox
+    Public WithEvents imgDesktopUnCheckAll As System.Windows.Forms.PictureBox
+    Public WithEvents imgDesktopCheckAll As System.Windows.Forms.PictureBox
+    Public WithEvents imgDesktopCheckHKLM As System.Windows.Forms.PictureBox
+    Public WithEvents imgDesktopCheckHKCU As System.Windows.Forms.PictureBox
+    Public WithEvents imgDesktopCheckHKCR As System.Windows.Forms.PictureBox
     Public WithEvents chkDisableDesktopCleanupWizard As System.Windows.Forms.CheckBox
     Public WithEvents chkRemoveArrowsFromShortcuts As System.Windows.Forms.CheckBox
     Public WithEvents chkRemoveShotcutToInNewShorcuts As System.Windows.Forms.CheckBox

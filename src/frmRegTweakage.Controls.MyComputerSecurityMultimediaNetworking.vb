@@ -41,7 +41,7 @@ Partial Class frmRegTweakage
     Public WithEvents imgMultimediaUnCheckAll As System.Windows.Forms.PictureBox
     Public WithEvents imgMultimediaCheckAll As System.Windows.Forms.PictureBox
     Public WithEvents frmMultimedia As System.Windows.Forms.GroupBox
-    Public WithEvents chkchkEnableCategorisedHeaderInCompileTweaksNetworking As System.Windows.Forms.CheckBox
+    Public WithEvents chkEnableCategorisedHeaderInCompileTweaksNetworking As System.Windows.Forms.CheckBox
     Public WithEvents chkRemoveSharedDocumentsFromMyComputer As System.Windows.Forms.CheckBox
     Public WithEvents chkMountNetDrivesFirst As System.Windows.Forms.CheckBox
     Public WithEvents chkSpeedUpBrowsingRemoteComputers As System.Windows.Forms.CheckBox

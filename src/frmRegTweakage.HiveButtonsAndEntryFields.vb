@@ -238,8 +238,8 @@ Partial Friend Class frmRegTweakage
 
 #Region "    Desktop              "
     '            Clicks             For ImageBoxes for %Tabs% = Desktop
-    Private Sub chkDesktopCheckAll_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) _
-    Handles chkDesktopCheckAll.Click
+    Private Sub imgDesktopCheckAll_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) _
+    Handles imgDesktopCheckAll.Click
         ' There are sixteen boxes here, each covered once by the hive handlers: 12 HKLM + 2 HKCR +
         ' 2 HKCU = 16. A new option follows the same rule as on the Start Menu tab: add it here,
         ' in UnCheckAll and in one hive handler.
@@ -260,8 +260,8 @@ Partial Friend Class frmRegTweakage
         chkPutMYBluetoothPlacesShortcutOnDesktop.CheckState = 1
         chkShowWindowsVersionOnDesktop.CheckState = 1
     End Sub
-    Private Sub chkDesktopUnCheckAll_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) _
-    Handles chkDesktopUnCheckAll.Click
+    Private Sub imgDesktopUnCheckAll_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) _
+    Handles imgDesktopUnCheckAll.Click
         ' This mirrors CheckAll box for box, setting 0 (Unchecked) instead of 1.
         chkSortMYComputerAboveMYDocumentsOnDesktop.CheckState = 0
         chkDisableDesktopCleanupWizard.CheckState = 0
@@ -280,8 +280,8 @@ Partial Friend Class frmRegTweakage
         chkPutMYBluetoothPlacesShortcutOnDesktop.CheckState = 0
         chkShowWindowsVersionOnDesktop.CheckState = 0
     End Sub
-    Private Sub chkDesktopCheckHKLM_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) _
-    Handles chkDesktopCheckHKLM.Click
+    Private Sub imgDesktopCheckHKLM_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) _
+    Handles imgDesktopCheckHKLM.Click
         chkDisableDesktopCleanupWizard.CheckState = 1
         chkPutMYComputerShortcutOnDesktop.CheckState = 1
         chkPutMYNetworkPlacesShortcutOnDesktop.CheckState = 1
@@ -295,13 +295,13 @@ Partial Friend Class frmRegTweakage
         chkPutDialupShortcutOnDesktop.CheckState = 1
         chkPutMYBluetoothPlacesShortcutOnDesktop.CheckState = 1
     End Sub
-    Private Sub chkDesktopCheckHKCR_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) _
-    Handles chkDesktopCheckHKCR.Click
+    Private Sub imgDesktopCheckHKCR_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) _
+    Handles imgDesktopCheckHKCR.Click
         chkSortMYComputerAboveMYDocumentsOnDesktop.CheckState = 1
         chkRemoveArrowsFromShortcuts.CheckState = 1
     End Sub
-    Private Sub chkDesktopCheckHKCU_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) _
-    Handles chkDesktopCheckHKCU.Click
+    Private Sub imgDesktopCheckHKCU_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) _
+    Handles imgDesktopCheckHKCU.Click
         chkRemoveShotcutToInNewShorcuts.CheckState = 1
         chkShowWindowsVersionOnDesktop.CheckState = 1
     End Sub

@@ -95,7 +95,7 @@ Partial Friend Class frmRegTweakage
 		Me.txtRegisteredOrganization = New System.Windows.Forms.TextBox
 		Me.txtRegisteredOwner = New System.Windows.Forms.TextBox
 		Me.chkChangeWindowsRegisteredOwnerOrganization = New System.Windows.Forms.CheckBox
-		Me.chkchkEnableCategorisedHeaderInCompileTweaksExplorer = New System.Windows.Forms.CheckBox
+		Me.chkEnableCategorisedHeaderInCompileTweaksExplorer = New System.Windows.Forms.CheckBox
 		Me.chkShowExtendedFileExtensions = New System.Windows.Forms.CheckBox
 		Me.chkShowProtectedSystemFiles = New System.Windows.Forms.CheckBox
 		Me.chkDisableWindowsTourBubblePopup = New System.Windows.Forms.CheckBox
@@ -176,7 +176,7 @@ Partial Friend Class frmRegTweakage
 		Me.imgMultimediaCheckHKCR = New System.Windows.Forms.PictureBox
 		Me.imgMultimediaCheckHKCU = New System.Windows.Forms.PictureBox
 		Me.frmNetworking = New System.Windows.Forms.GroupBox
-		Me.chkchkEnableCategorisedHeaderInCompileTweaksNetworking = New System.Windows.Forms.CheckBox
+		Me.chkEnableCategorisedHeaderInCompileTweaksNetworking = New System.Windows.Forms.CheckBox
 		Me.chkRemoveSharedDocumentsFromMyComputer = New System.Windows.Forms.CheckBox
 		Me.chkMountNetDrivesFirst = New System.Windows.Forms.CheckBox
 		Me.chkSpeedUpBrowsingRemoteComputers = New System.Windows.Forms.CheckBox
@@ -417,11 +417,11 @@ Partial Friend Class frmRegTweakage
 		Me.chkPutMYDocumentsShortcutOnDesktop = New System.Windows.Forms.CheckBox
 		Me.chkPutMYNetworkPlacesShortcutOnDesktop = New System.Windows.Forms.CheckBox
 		Me.chkEnableCategorisedHeaderInCompileTweaksDesktop = New System.Windows.Forms.CheckBox
-		Me.chkDesktopUnCheckAll = New System.Windows.Forms.PictureBox
-		Me.chkDesktopCheckAll = New System.Windows.Forms.PictureBox
-		Me.chkDesktopCheckHKLM = New System.Windows.Forms.PictureBox
-		Me.chkDesktopCheckHKCU = New System.Windows.Forms.PictureBox
-		Me.chkDesktopCheckHKCR = New System.Windows.Forms.PictureBox
+		Me.imgDesktopUnCheckAll = New System.Windows.Forms.PictureBox
+		Me.imgDesktopCheckAll = New System.Windows.Forms.PictureBox
+		Me.imgDesktopCheckHKLM = New System.Windows.Forms.PictureBox
+		Me.imgDesktopCheckHKCU = New System.Windows.Forms.PictureBox
+		Me.imgDesktopCheckHKCR = New System.Windows.Forms.PictureBox
 		Me.chkDisableDesktopCleanupWizard = New System.Windows.Forms.CheckBox
 		Me.chkRemoveArrowsFromShortcuts = New System.Windows.Forms.CheckBox
 		Me.chkRemoveShotcutToInNewShorcuts = New System.Windows.Forms.CheckBox

@@ -129,7 +129,7 @@ Partial Friend Class frmRegTweakage
 		Me.frmWindowsExplorer.Controls.Add(Me.txtRegisteredOrganization)
 		Me.frmWindowsExplorer.Controls.Add(Me.txtRegisteredOwner)
 		Me.frmWindowsExplorer.Controls.Add(Me.chkChangeWindowsRegisteredOwnerOrganization)
-		Me.frmWindowsExplorer.Controls.Add(Me.chkchkEnableCategorisedHeaderInCompileTweaksExplorer)
+		Me.frmWindowsExplorer.Controls.Add(Me.chkEnableCategorisedHeaderInCompileTweaksExplorer)
 		Me.frmWindowsExplorer.Controls.Add(Me.chkShowExtendedFileExtensions)
 		Me.frmWindowsExplorer.Controls.Add(Me.chkShowProtectedSystemFiles)
 		Me.frmWindowsExplorer.Controls.Add(Me.chkDisableWindowsTourBubblePopup)
@@ -290,17 +290,17 @@ Partial Friend Class frmRegTweakage
 		Me.chkChangeWindowsRegisteredOwnerOrganization.Size = New System.Drawing.Size(384, 13)
 		Me.chkChangeWindowsRegisteredOwnerOrganization.TabIndex = 233
 		Me.chkChangeWindowsRegisteredOwnerOrganization.Text = "Change Windows Registered Owner/Organization (Enter Below) (HKLM)"
-		Me.chkchkEnableCategorisedHeaderInCompileTweaksExplorer.BackColor = System.Drawing.Color.Transparent
-		Me.chkchkEnableCategorisedHeaderInCompileTweaksExplorer.Cursor = System.Windows.Forms.Cursors.Default
-		Me.chkchkEnableCategorisedHeaderInCompileTweaksExplorer.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-		Me.chkchkEnableCategorisedHeaderInCompileTweaksExplorer.Font = New System.Drawing.Font("Arial", 8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-		Me.chkchkEnableCategorisedHeaderInCompileTweaksExplorer.ForeColor = System.Drawing.SystemColors.WindowText
-		Me.chkchkEnableCategorisedHeaderInCompileTweaksExplorer.Location = New System.Drawing.Point(16, 24)
-		Me.chkchkEnableCategorisedHeaderInCompileTweaksExplorer.Name = "chkchkEnableCategorisedHeaderInCompileTweaksExplorer"
-		Me.chkchkEnableCategorisedHeaderInCompileTweaksExplorer.RightToLeft = System.Windows.Forms.RightToLeft.No
-		Me.chkchkEnableCategorisedHeaderInCompileTweaksExplorer.Size = New System.Drawing.Size(265, 13)
-		Me.chkchkEnableCategorisedHeaderInCompileTweaksExplorer.TabIndex = 202
-		Me.chkchkEnableCategorisedHeaderInCompileTweaksExplorer.Text = "Enable Categorised Header In File"
+		Me.chkEnableCategorisedHeaderInCompileTweaksExplorer.BackColor = System.Drawing.Color.Transparent
+		Me.chkEnableCategorisedHeaderInCompileTweaksExplorer.Cursor = System.Windows.Forms.Cursors.Default
+		Me.chkEnableCategorisedHeaderInCompileTweaksExplorer.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+		Me.chkEnableCategorisedHeaderInCompileTweaksExplorer.Font = New System.Drawing.Font("Arial", 8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me.chkEnableCategorisedHeaderInCompileTweaksExplorer.ForeColor = System.Drawing.SystemColors.WindowText
+		Me.chkEnableCategorisedHeaderInCompileTweaksExplorer.Location = New System.Drawing.Point(16, 24)
+		Me.chkEnableCategorisedHeaderInCompileTweaksExplorer.Name = "chkEnableCategorisedHeaderInCompileTweaksExplorer"
+		Me.chkEnableCategorisedHeaderInCompileTweaksExplorer.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me.chkEnableCategorisedHeaderInCompileTweaksExplorer.Size = New System.Drawing.Size(265, 13)
+		Me.chkEnableCategorisedHeaderInCompileTweaksExplorer.TabIndex = 202
+		Me.chkEnableCategorisedHeaderInCompileTweaksExplorer.Text = "Enable Categorised Header In File"
 		Me.chkShowExtendedFileExtensions.BackColor = System.Drawing.Color.Transparent
 		Me.chkShowExtendedFileExtensions.Cursor = System.Windows.Forms.Cursors.Default
 		Me.chkShowExtendedFileExtensions.FlatStyle = System.Windows.Forms.FlatStyle.Flat

@@ -263,7 +263,7 @@ Partial Friend Class frmRegTweakage
 		imgMultimediaCheckHKCU.TabIndex = 216
 		imgMultimediaCheckHKCU.TabStop = False
 		frmNetworking.BackColor = System.Drawing.Color.Transparent
-		frmNetworking.Controls.Add(chkchkEnableCategorisedHeaderInCompileTweaksNetworking)
+		frmNetworking.Controls.Add(chkEnableCategorisedHeaderInCompileTweaksNetworking)
 		frmNetworking.Controls.Add(chkRemoveSharedDocumentsFromMyComputer)
 		frmNetworking.Controls.Add(chkMountNetDrivesFirst)
 		frmNetworking.Controls.Add(chkSpeedUpBrowsingRemoteComputers)
@@ -288,17 +288,17 @@ Partial Friend Class frmRegTweakage
 		frmNetworking.TabIndex = 34
 		frmNetworking.TabStop = False
 		frmNetworking.Text = "Networking"
-		chkchkEnableCategorisedHeaderInCompileTweaksNetworking.BackColor = System.Drawing.Color.Transparent
-		chkchkEnableCategorisedHeaderInCompileTweaksNetworking.Cursor = System.Windows.Forms.Cursors.Default
-		chkchkEnableCategorisedHeaderInCompileTweaksNetworking.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-		chkchkEnableCategorisedHeaderInCompileTweaksNetworking.Font = New System.Drawing.Font("Arial", 8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-		chkchkEnableCategorisedHeaderInCompileTweaksNetworking.ForeColor = System.Drawing.SystemColors.WindowText
-		chkchkEnableCategorisedHeaderInCompileTweaksNetworking.Location = New System.Drawing.Point(16, 24)
-		chkchkEnableCategorisedHeaderInCompileTweaksNetworking.Name = "chkchkEnableCategorisedHeaderInCompileTweaksNetworking"
-		chkchkEnableCategorisedHeaderInCompileTweaksNetworking.RightToLeft = System.Windows.Forms.RightToLeft.No
-		chkchkEnableCategorisedHeaderInCompileTweaksNetworking.Size = New System.Drawing.Size(265, 13)
-		chkchkEnableCategorisedHeaderInCompileTweaksNetworking.TabIndex = 194
-		chkchkEnableCategorisedHeaderInCompileTweaksNetworking.Text = "Enable Categorised Header In File"
+		chkEnableCategorisedHeaderInCompileTweaksNetworking.BackColor = System.Drawing.Color.Transparent
+		chkEnableCategorisedHeaderInCompileTweaksNetworking.Cursor = System.Windows.Forms.Cursors.Default
+		chkEnableCategorisedHeaderInCompileTweaksNetworking.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+		chkEnableCategorisedHeaderInCompileTweaksNetworking.Font = New System.Drawing.Font("Arial", 8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		chkEnableCategorisedHeaderInCompileTweaksNetworking.ForeColor = System.Drawing.SystemColors.WindowText
+		chkEnableCategorisedHeaderInCompileTweaksNetworking.Location = New System.Drawing.Point(16, 24)
+		chkEnableCategorisedHeaderInCompileTweaksNetworking.Name = "chkEnableCategorisedHeaderInCompileTweaksNetworking"
+		chkEnableCategorisedHeaderInCompileTweaksNetworking.RightToLeft = System.Windows.Forms.RightToLeft.No
+		chkEnableCategorisedHeaderInCompileTweaksNetworking.Size = New System.Drawing.Size(265, 13)
+		chkEnableCategorisedHeaderInCompileTweaksNetworking.TabIndex = 194
+		chkEnableCategorisedHeaderInCompileTweaksNetworking.Text = "Enable Categorised Header In File"
 		chkRemoveSharedDocumentsFromMyComputer.BackColor = System.Drawing.Color.Transparent
 		chkRemoveSharedDocumentsFromMyComputer.Cursor = System.Windows.Forms.Cursors.Default
 		chkRemoveSharedDocumentsFromMyComputer.FlatStyle = System.Windows.Forms.FlatStyle.Flat

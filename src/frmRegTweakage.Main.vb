@@ -97,7 +97,7 @@ Partial Friend Class frmRegTweakage
     Public WithEvents chkAddCopyToToRightClickMenu As System.Windows.Forms.CheckBox
     Public WithEvents imgMenuUnCheckAll As System.Windows.Forms.PictureBox
     Public WithEvents imgMenuCheckAll As System.Windows.Forms.PictureBox
-    Public WithEvents chkchkEnableCategorisedHeaderInCompileTweaksExplorer As System.Windows.Forms.CheckBox
+    Public WithEvents chkEnableCategorisedHeaderInCompileTweaksExplorer As System.Windows.Forms.CheckBox
     Public WithEvents chkShowExtendedFileExtensions As System.Windows.Forms.CheckBox
     Public WithEvents chkShowProtectedSystemFiles As System.Windows.Forms.CheckBox
     Public WithEvents chkAddAdministrativeToolsToTheStartMenu As System.Windows.Forms.CheckBox

@@ -131,7 +131,7 @@ Partial Friend Class frmRegTweakage
         bw.Write(chkSetInternetExplorerToFullScreen.Checked) '74
         bw.Write(chkLockDefaultBrowser.Checked) '75
         'Networking
-        bw.Write(chkchkEnableCategorisedHeaderInCompileTweaksNetworking.Checked) '76
+        bw.Write(chkEnableCategorisedHeaderInCompileTweaksNetworking.Checked) '76
         bw.Write(chkRemoveSignUpWithPassportWizard.Checked) '77
         bw.Write(chkStoreMoreDNSEntries.Checked) '78
         bw.Write(chkMaximizeNumberOfSimultaneousConnections.Checked) '79
@@ -187,7 +187,7 @@ Partial Friend Class frmRegTweakage
         bw.Write(chkDisableMSNFromStartup.Checked) '124
         bw.Write(chkDisableAnyDVDFromStartup.Checked) '125
         'Windows Explorer
-        bw.Write(chkchkEnableCategorisedHeaderInCompileTweaksExplorer.Checked) '126
+        bw.Write(chkEnableCategorisedHeaderInCompileTweaksExplorer.Checked) '126
         bw.Write(chkHideProtectedSystemFiles.Checked) '127
         bw.Write(chkShowProtectedSystemFiles.Checked) '128
         bw.Write(chkShowFileExtensions.Checked) '129
