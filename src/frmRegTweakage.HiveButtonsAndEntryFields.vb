@@ -8,24 +8,22 @@ Partial Friend Class frmRegTweakage
     '            Clicks             For ImageBoxes for %Tabs% = Explorer
     Private Sub imgExplorerCheckHKCU_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) _
     Handles imgExplorerCheckHKCU.Click
-        ' Assigning 1 converts to CheckState.Checked (0 is Unchecked, 2 Indeterminate). This
-        ' implicit Integer-to-enum conversion compiles only with Option Strict Off. Hive buttons
-        ' only ever check boxes. Boxes of other hives, and boxes already checked, keep their
-        ' state.
-        chkHideProtectedSystemFiles.CheckState = 1
+        ' Hive buttons only ever check boxes. Boxes of other hives, and boxes already checked,
+        ' keep their state.
+        chkHideProtectedSystemFiles.CheckState = System.Windows.Forms.CheckState.Checked
         ' The setter raises CheckStateChanged and CheckedChanged only when the value actually
         ' changes. A second click on the same hive button therefore raises no further events.
-        chkShowProtectedSystemFiles.CheckState = 1
-        chkShowFileExtensions.CheckState = 1
-        chkDisableTheBalloonTips.CheckState = 1
-        chkDisableRecycleBinDeleteConfirmation.CheckState = 1
-        chkDisableSystemBeeps.CheckState = 1
-        chkEnableKeyboardNumLock.CheckState = 1
+        chkShowProtectedSystemFiles.CheckState = System.Windows.Forms.CheckState.Checked
+        chkShowFileExtensions.CheckState = System.Windows.Forms.CheckState.Checked
+        chkDisableTheBalloonTips.CheckState = System.Windows.Forms.CheckState.Checked
+        chkDisableRecycleBinDeleteConfirmation.CheckState = System.Windows.Forms.CheckState.Checked
+        chkDisableSystemBeeps.CheckState = System.Windows.Forms.CheckState.Checked
+        chkEnableKeyboardNumLock.CheckState = System.Windows.Forms.CheckState.Checked
     End Sub
     Private Sub imgExplorerCheckHKCR_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) _
     Handles imgExplorerCheckHKCR.Click
-        chkShowExtendedFileExtensions.CheckState = 1
-        chkEnableRenamingOfRecycleBin.CheckState = 1
+        chkShowExtendedFileExtensions.CheckState = System.Windows.Forms.CheckState.Checked
+        chkEnableRenamingOfRecycleBin.CheckState = System.Windows.Forms.CheckState.Checked
     End Sub
 #End Region
 
@@ -35,20 +33,20 @@ Partial Friend Class frmRegTweakage
     Handles imgNetworkingCheckHKLM.Click
         ' The same check-only rule holds for every hive button. Nothing here clears a box that the
         ' user checked before.
-        chkStoreMoreDNSEntries.CheckState = 1
-        chkEnableFasterWebPageLoading.CheckState = 1
-        chkDisableQualityOfServiceQoS.CheckState = 1
-        chkShowLanErrors.CheckState = 1
-        chkIncreaseNetworkThroughput.CheckState = 1
-        chkIncreaseRemoteProcedureCallRPCPacketSize.CheckState = 1
-        chkSpeedUpBrowsingRemoteComputers.CheckState = 1
-        chkMountNetDrivesFirst.CheckState = 1
-        chkRemoveSharedDocumentsFromMyComputer.CheckState = 1
+        chkStoreMoreDNSEntries.CheckState = System.Windows.Forms.CheckState.Checked
+        chkEnableFasterWebPageLoading.CheckState = System.Windows.Forms.CheckState.Checked
+        chkDisableQualityOfServiceQoS.CheckState = System.Windows.Forms.CheckState.Checked
+        chkShowLanErrors.CheckState = System.Windows.Forms.CheckState.Checked
+        chkIncreaseNetworkThroughput.CheckState = System.Windows.Forms.CheckState.Checked
+        chkIncreaseRemoteProcedureCallRPCPacketSize.CheckState = System.Windows.Forms.CheckState.Checked
+        chkSpeedUpBrowsingRemoteComputers.CheckState = System.Windows.Forms.CheckState.Checked
+        chkMountNetDrivesFirst.CheckState = System.Windows.Forms.CheckState.Checked
+        chkRemoveSharedDocumentsFromMyComputer.CheckState = System.Windows.Forms.CheckState.Checked
     End Sub
     Private Sub imgNetworkingCheckHKCU_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) _
     Handles imgNetworkingCheckHKCU.Click
-        chkRemoveSignUpWithPassportWizard.CheckState = 1
-        chkMaximizeNumberOfSimultaneousConnections.CheckState = 1
+        chkRemoveSignUpWithPassportWizard.CheckState = System.Windows.Forms.CheckState.Checked
+        chkMaximizeNumberOfSimultaneousConnections.CheckState = System.Windows.Forms.CheckState.Checked
     End Sub
 #End Region
 
@@ -56,21 +54,21 @@ Partial Friend Class frmRegTweakage
     '            Clicks             For ImageBoxes for %Tabs% = Startup Shutdown
     Private Sub imgStartUpShutdownCheckHKLM_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) _
     Handles imgStartUpShutdownCheckHKLM.Click
-        chkDisableAutomaticRestartInTheEventOfABSOD.CheckState = 1
-        chkPrefetcherTweak.CheckState = 1
-        chkMakeTheWindowsXPRegistrationWithMicrosoftUnnecessary.CheckState = 1
-        chkDisableGroupPolicyDuplication.CheckState = 1
-        chkClearThePageFileAtSystemShutdown.CheckState = 1
-        chkDisableHibernation.CheckState = 1
-        chkDisableNeroCheckFromStartup.CheckState = 1
-        chkPowerComputerOffAfterShutdown.CheckState = 1
-        chkDisableAnyDVDFromStartup.CheckState = 1
+        chkDisableAutomaticRestartInTheEventOfABSOD.CheckState = System.Windows.Forms.CheckState.Checked
+        chkPrefetcherTweak.CheckState = System.Windows.Forms.CheckState.Checked
+        chkMakeTheWindowsXPRegistrationWithMicrosoftUnnecessary.CheckState = System.Windows.Forms.CheckState.Checked
+        chkDisableGroupPolicyDuplication.CheckState = System.Windows.Forms.CheckState.Checked
+        chkClearThePageFileAtSystemShutdown.CheckState = System.Windows.Forms.CheckState.Checked
+        chkDisableHibernation.CheckState = System.Windows.Forms.CheckState.Checked
+        chkDisableNeroCheckFromStartup.CheckState = System.Windows.Forms.CheckState.Checked
+        chkPowerComputerOffAfterShutdown.CheckState = System.Windows.Forms.CheckState.Checked
+        chkDisableAnyDVDFromStartup.CheckState = System.Windows.Forms.CheckState.Checked
     End Sub
     Private Sub imgStartUpShutdownCheckHKCU_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) _
     Handles imgStartUpShutdownCheckHKCU.Click
-        chkDisableWelcomeToWindowsSplashScreen.CheckState = 1
-        chkSpeedUpShutdown.CheckState = 1
-        chkDisableMSNFromStartup.CheckState = 1
+        chkDisableWelcomeToWindowsSplashScreen.CheckState = System.Windows.Forms.CheckState.Checked
+        chkSpeedUpShutdown.CheckState = System.Windows.Forms.CheckState.Checked
+        chkDisableMSNFromStartup.CheckState = System.Windows.Forms.CheckState.Checked
     End Sub
 #End Region
 
@@ -78,18 +76,18 @@ Partial Friend Class frmRegTweakage
     '            Clicks             For ImageBoxes for %Tabs% = Internet Explorer 2
     Private Sub imgInternetExplorer2CheckHKLM_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) _
     Handles imgInternetExplorer2CheckHKLM.Click
-        chkDisableSpyingByWebsites.CheckState = 1
-        chkRemoveNortonAntivirusFromIEToolbarList.CheckState = 1
+        chkDisableSpyingByWebsites.CheckState = System.Windows.Forms.CheckState.Checked
+        chkRemoveNortonAntivirusFromIEToolbarList.CheckState = System.Windows.Forms.CheckState.Checked
     End Sub
     Private Sub imgInternetExplorer2CheckHKCU_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) _
     Handles imgInternetExplorer2CheckHKCU.Click
-        chkEnableGoogleAsMainDefaultSearchPage.CheckState = 1
-        chkUseSmoothScrolling.CheckState = 1
-        chkSetHowLongHistoryIsStored.CheckState = 1
-        chkLaunchIEBrowserInSeperateProcesses.CheckState = 1
-        chkDisableIEWindowsFromBeingReUsed.CheckState = 1
-        chkSetInternetExplorerToFullScreen.CheckState = 1
-        chkLockDefaultBrowser.CheckState = 1
+        chkEnableGoogleAsMainDefaultSearchPage.CheckState = System.Windows.Forms.CheckState.Checked
+        chkUseSmoothScrolling.CheckState = System.Windows.Forms.CheckState.Checked
+        chkSetHowLongHistoryIsStored.CheckState = System.Windows.Forms.CheckState.Checked
+        chkLaunchIEBrowserInSeperateProcesses.CheckState = System.Windows.Forms.CheckState.Checked
+        chkDisableIEWindowsFromBeingReUsed.CheckState = System.Windows.Forms.CheckState.Checked
+        chkSetInternetExplorerToFullScreen.CheckState = System.Windows.Forms.CheckState.Checked
+        chkLockDefaultBrowser.CheckState = System.Windows.Forms.CheckState.Checked
     End Sub
 #End Region
 
@@ -97,28 +95,28 @@ Partial Friend Class frmRegTweakage
     '            Clicks             For ImageBoxes for %Tabs% = Internet Explorer
     Private Sub imgInternetExplorerCheckHKLM_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) _
     Handles imgInternetExplorerCheckHKLM.Click
-        chkEnableInternetConnectionFirewall.CheckState = 1
-        chkEnableInternetConnectionSharing.CheckState = 1
-        chkAddGovernmentAndMilitaryToAutoURLSearches.CheckState = 1
-        chkMaxInternetExplorerSimultaneousDownloadsTo10.CheckState = 1
-        chkDisableAutoReSizeOfImages.CheckState = 1
-        chkRemoveAllInternetExplorerAddOns.CheckState = 1
+        chkEnableInternetConnectionFirewall.CheckState = System.Windows.Forms.CheckState.Checked
+        chkEnableInternetConnectionSharing.CheckState = System.Windows.Forms.CheckState.Checked
+        chkAddGovernmentAndMilitaryToAutoURLSearches.CheckState = System.Windows.Forms.CheckState.Checked
+        chkMaxInternetExplorerSimultaneousDownloadsTo10.CheckState = System.Windows.Forms.CheckState.Checked
+        chkDisableAutoReSizeOfImages.CheckState = System.Windows.Forms.CheckState.Checked
+        chkRemoveAllInternetExplorerAddOns.CheckState = System.Windows.Forms.CheckState.Checked
     End Sub
     Private Sub imgInternetExplorerCheckHKCU_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) _
     Handles imgInternetExplorerCheckHKCU.Click
-        chkDisableInternetExplorerSendInformationToTheInternetPrompt.CheckState = 1
-        chkDisableInternetExplorerAutoCompletePrompt.CheckState = 1
-        chkDisableInternetExplorerCookiePrivacyIconPrompt.CheckState = 1
-        chkSetTheInternetExplorerWindowTitle.CheckState = 1
-        chkSetTheInternetExplorerHomePage.CheckState = 1
-        chkEmptyTemporaryInternetFilesFolderWhenBrowserIsClosed.CheckState = 1
-        chkSkipInternetConnectionWizard.CheckState = 1
-        chkDisableLinksFolderInFavorites.CheckState = 1
-        chkDisableIEScriptDebugger.CheckState = 1
-        chkEnableInternetExplorerStatusBar.CheckState = 1
-        chkDisableInstallOnDemandSettings.CheckState = 1
-        chkRemoveGOButtonInAddressBar.CheckState = 1
-        chkRemoveUnderlineFromLinks.CheckState = 1
+        chkDisableInternetExplorerSendInformationToTheInternetPrompt.CheckState = System.Windows.Forms.CheckState.Checked
+        chkDisableInternetExplorerAutoCompletePrompt.CheckState = System.Windows.Forms.CheckState.Checked
+        chkDisableInternetExplorerCookiePrivacyIconPrompt.CheckState = System.Windows.Forms.CheckState.Checked
+        chkSetTheInternetExplorerWindowTitle.CheckState = System.Windows.Forms.CheckState.Checked
+        chkSetTheInternetExplorerHomePage.CheckState = System.Windows.Forms.CheckState.Checked
+        chkEmptyTemporaryInternetFilesFolderWhenBrowserIsClosed.CheckState = System.Windows.Forms.CheckState.Checked
+        chkSkipInternetConnectionWizard.CheckState = System.Windows.Forms.CheckState.Checked
+        chkDisableLinksFolderInFavorites.CheckState = System.Windows.Forms.CheckState.Checked
+        chkDisableIEScriptDebugger.CheckState = System.Windows.Forms.CheckState.Checked
+        chkEnableInternetExplorerStatusBar.CheckState = System.Windows.Forms.CheckState.Checked
+        chkDisableInstallOnDemandSettings.CheckState = System.Windows.Forms.CheckState.Checked
+        chkRemoveGOButtonInAddressBar.CheckState = System.Windows.Forms.CheckState.Checked
+        chkRemoveUnderlineFromLinks.CheckState = System.Windows.Forms.CheckState.Checked
     End Sub
 #End Region
 
@@ -126,18 +124,18 @@ Partial Friend Class frmRegTweakage
     '            Clicks             For ImageBoxes for %Tabs% = Servicepack2
     Private Sub imgServicePack2CheckHKLM_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) _
     Handles imgServicePack2CheckHKLM.Click
-        chkDisableSearchingWindowsUpdateForDrivers.CheckState = 1
-        chkDisableSecurityCenter.CheckState = 1
-        chkDisableAntiVirusNotifications.CheckState = 1
-        chkDisableFirewallNotifications.CheckState = 1
-        chkOverrideAntiVirus.CheckState = 1
-        chkOverrideWindowsFirewall.CheckState = 1
+        chkDisableSearchingWindowsUpdateForDrivers.CheckState = System.Windows.Forms.CheckState.Checked
+        chkDisableSecurityCenter.CheckState = System.Windows.Forms.CheckState.Checked
+        chkDisableAntiVirusNotifications.CheckState = System.Windows.Forms.CheckState.Checked
+        chkDisableFirewallNotifications.CheckState = System.Windows.Forms.CheckState.Checked
+        chkOverrideAntiVirus.CheckState = System.Windows.Forms.CheckState.Checked
+        chkOverrideWindowsFirewall.CheckState = System.Windows.Forms.CheckState.Checked
     End Sub
     Private Sub imgServicePack2CheckHKCU_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) _
     Handles imgServicePack2CheckHKCU.Click
-        chkDisablePopupForRunningFilesYouDownloadFromInternet.CheckState = 1
-        chkDisableInformationBarPromptInInternetExplorer.CheckState = 1
-        chkRemoveDisplayOfZoneInfomationInFileProperties.CheckState = 1
+        chkDisablePopupForRunningFilesYouDownloadFromInternet.CheckState = System.Windows.Forms.CheckState.Checked
+        chkDisableInformationBarPromptInInternetExplorer.CheckState = System.Windows.Forms.CheckState.Checked
+        chkRemoveDisplayOfZoneInfomationInFileProperties.CheckState = System.Windows.Forms.CheckState.Checked
     End Sub
 #End Region
 
@@ -158,20 +156,20 @@ Partial Friend Class frmRegTweakage
         ' This list is identical to the HKCU list below, so every option on Applications page 2 is
         ' set by the HKCU button. An option from another hive would go here and in UnCheckAll, but
         ' not in the HKCU handler.
-        chkRegisterWinZIP.CheckState = 1
-        chkRegistercoverXP.CheckState = 1
+        chkRegisterWinZIP.CheckState = System.Windows.Forms.CheckState.Checked
+        chkRegistercoverXP.CheckState = System.Windows.Forms.CheckState.Checked
     End Sub
     Private Sub imgApps2UnCheckAll_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) _
     Handles imgApps2UnCheckAll.Click
         ' This must clear exactly the boxes that Check-all sets. Otherwise a box checked by
         ' Check-all survives UnCheckAll.
-        chkRegisterWinZIP.CheckState = 0
-        chkRegistercoverXP.CheckState = 0
+        chkRegisterWinZIP.CheckState = System.Windows.Forms.CheckState.Unchecked
+        chkRegistercoverXP.CheckState = System.Windows.Forms.CheckState.Unchecked
     End Sub
     Private Sub imgApps2CheckHKCU_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) _
     Handles imgApps2CheckHKCU.Click
-        chkRegisterWinZIP.CheckState = 1
-        chkRegistercoverXP.CheckState = 1
+        chkRegisterWinZIP.CheckState = System.Windows.Forms.CheckState.Checked
+        chkRegistercoverXP.CheckState = System.Windows.Forms.CheckState.Checked
     End Sub
 #End Region
 
@@ -182,57 +180,57 @@ Partial Friend Class frmRegTweakage
         ' The twelve boxes here split exactly across the hive handlers: 3 HKLM + 8 HKCU + 1 HKCR =
         ' 12. A new option goes here, in UnCheckAll and in exactly one hive handler. Otherwise the
         ' three hive buttons together no longer match Check-all.
-        chkDisableLanguageBarFromTaskbar.CheckState = 1
-        chkDisableGroupingOfSimilarTaskbarButtons.CheckState = 1
-        chkDisableAutoHidingOfInactiveTaskbarIcons.CheckState = 1
-        chkSortStartMenuAndFavoritesInAlphabeticalOrder.CheckState = 1
-        chkDisableStartMenuPoppingUpOnFirstBoot.CheckState = 1
-        chkDisableHighlightingOfNewApplicationsInStartMenu.CheckState = 1
-        chkAddAdministrativeToolsToTheStartMenu.CheckState = 1
-        chkRemoveLogoffFromStartMenu.CheckState = 1
-        chkRemoveMyPicturesMyMusicRecentDocsFromStartMenu.CheckState = 1
-        chkRemoveFrequentlyAccessedProgramsListFromStartMenu.CheckState = 1
-        chkLockTheTaskBar.CheckState = 1
-        chkRemoveUsernameFromTheStartMenu.CheckState = 1
+        chkDisableLanguageBarFromTaskbar.CheckState = System.Windows.Forms.CheckState.Checked
+        chkDisableGroupingOfSimilarTaskbarButtons.CheckState = System.Windows.Forms.CheckState.Checked
+        chkDisableAutoHidingOfInactiveTaskbarIcons.CheckState = System.Windows.Forms.CheckState.Checked
+        chkSortStartMenuAndFavoritesInAlphabeticalOrder.CheckState = System.Windows.Forms.CheckState.Checked
+        chkDisableStartMenuPoppingUpOnFirstBoot.CheckState = System.Windows.Forms.CheckState.Checked
+        chkDisableHighlightingOfNewApplicationsInStartMenu.CheckState = System.Windows.Forms.CheckState.Checked
+        chkAddAdministrativeToolsToTheStartMenu.CheckState = System.Windows.Forms.CheckState.Checked
+        chkRemoveLogoffFromStartMenu.CheckState = System.Windows.Forms.CheckState.Checked
+        chkRemoveMyPicturesMyMusicRecentDocsFromStartMenu.CheckState = System.Windows.Forms.CheckState.Checked
+        chkRemoveFrequentlyAccessedProgramsListFromStartMenu.CheckState = System.Windows.Forms.CheckState.Checked
+        chkLockTheTaskBar.CheckState = System.Windows.Forms.CheckState.Checked
+        chkRemoveUsernameFromTheStartMenu.CheckState = System.Windows.Forms.CheckState.Checked
     End Sub
     Private Sub imgStartMenuTaskBarUnCheckAll_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) _
     Handles imgStartMenuTaskBarUnCheckAll.Click
-        ' This mirrors CheckAll box for box, setting 0 (Unchecked) instead of 1.
-        chkDisableLanguageBarFromTaskbar.CheckState = 0
-        chkDisableGroupingOfSimilarTaskbarButtons.CheckState = 0
-        chkDisableAutoHidingOfInactiveTaskbarIcons.CheckState = 0
-        chkSortStartMenuAndFavoritesInAlphabeticalOrder.CheckState = 0
-        chkDisableStartMenuPoppingUpOnFirstBoot.CheckState = 0
-        chkDisableHighlightingOfNewApplicationsInStartMenu.CheckState = 0
-        chkAddAdministrativeToolsToTheStartMenu.CheckState = 0
-        chkRemoveLogoffFromStartMenu.CheckState = 0
-        chkRemoveMyPicturesMyMusicRecentDocsFromStartMenu.CheckState = 0
-        chkRemoveFrequentlyAccessedProgramsListFromStartMenu.CheckState = 0
-        chkLockTheTaskBar.CheckState = 0
-        chkRemoveUsernameFromTheStartMenu.CheckState = 0
+        ' This mirrors CheckAll box for box, setting Unchecked instead of Checked.
+        chkDisableLanguageBarFromTaskbar.CheckState = System.Windows.Forms.CheckState.Unchecked
+        chkDisableGroupingOfSimilarTaskbarButtons.CheckState = System.Windows.Forms.CheckState.Unchecked
+        chkDisableAutoHidingOfInactiveTaskbarIcons.CheckState = System.Windows.Forms.CheckState.Unchecked
+        chkSortStartMenuAndFavoritesInAlphabeticalOrder.CheckState = System.Windows.Forms.CheckState.Unchecked
+        chkDisableStartMenuPoppingUpOnFirstBoot.CheckState = System.Windows.Forms.CheckState.Unchecked
+        chkDisableHighlightingOfNewApplicationsInStartMenu.CheckState = System.Windows.Forms.CheckState.Unchecked
+        chkAddAdministrativeToolsToTheStartMenu.CheckState = System.Windows.Forms.CheckState.Unchecked
+        chkRemoveLogoffFromStartMenu.CheckState = System.Windows.Forms.CheckState.Unchecked
+        chkRemoveMyPicturesMyMusicRecentDocsFromStartMenu.CheckState = System.Windows.Forms.CheckState.Unchecked
+        chkRemoveFrequentlyAccessedProgramsListFromStartMenu.CheckState = System.Windows.Forms.CheckState.Unchecked
+        chkLockTheTaskBar.CheckState = System.Windows.Forms.CheckState.Unchecked
+        chkRemoveUsernameFromTheStartMenu.CheckState = System.Windows.Forms.CheckState.Unchecked
     End Sub
     Private Sub imgStartMenuTaskBarCheckHKLM_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) _
     Handles imgStartMenuTaskBarCheckHKLM.Click
         ' Keep the three hive lists disjoint. A box listed under two hives would be checked by
         ' either button, and the counts against CheckAll would no longer add up.
-        chkDisableAutoHidingOfInactiveTaskbarIcons.CheckState = 1
-        chkDisableStartMenuPoppingUpOnFirstBoot.CheckState = 1
-        chkRemoveMyPicturesMyMusicRecentDocsFromStartMenu.CheckState = 1
+        chkDisableAutoHidingOfInactiveTaskbarIcons.CheckState = System.Windows.Forms.CheckState.Checked
+        chkDisableStartMenuPoppingUpOnFirstBoot.CheckState = System.Windows.Forms.CheckState.Checked
+        chkRemoveMyPicturesMyMusicRecentDocsFromStartMenu.CheckState = System.Windows.Forms.CheckState.Checked
     End Sub
     Private Sub imgStartMenuTaskBarCheckHKCU_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) _
     Handles imgStartMenuTaskBarCheckHKCU.Click
-        chkDisableGroupingOfSimilarTaskbarButtons.CheckState = 1
-        chkSortStartMenuAndFavoritesInAlphabeticalOrder.CheckState = 1
-        chkDisableHighlightingOfNewApplicationsInStartMenu.CheckState = 1
-        chkAddAdministrativeToolsToTheStartMenu.CheckState = 1
-        chkRemoveLogoffFromStartMenu.CheckState = 1
-        chkRemoveFrequentlyAccessedProgramsListFromStartMenu.CheckState = 1
-        chkLockTheTaskBar.CheckState = 1
-        chkRemoveUsernameFromTheStartMenu.CheckState = 1
+        chkDisableGroupingOfSimilarTaskbarButtons.CheckState = System.Windows.Forms.CheckState.Checked
+        chkSortStartMenuAndFavoritesInAlphabeticalOrder.CheckState = System.Windows.Forms.CheckState.Checked
+        chkDisableHighlightingOfNewApplicationsInStartMenu.CheckState = System.Windows.Forms.CheckState.Checked
+        chkAddAdministrativeToolsToTheStartMenu.CheckState = System.Windows.Forms.CheckState.Checked
+        chkRemoveLogoffFromStartMenu.CheckState = System.Windows.Forms.CheckState.Checked
+        chkRemoveFrequentlyAccessedProgramsListFromStartMenu.CheckState = System.Windows.Forms.CheckState.Checked
+        chkLockTheTaskBar.CheckState = System.Windows.Forms.CheckState.Checked
+        chkRemoveUsernameFromTheStartMenu.CheckState = System.Windows.Forms.CheckState.Checked
     End Sub
     Private Sub imgStartMenuTaskBarCheckHKCR_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) _
     Handles imgStartMenuTaskBarCheckHKCR.Click
-        chkDisableLanguageBarFromTaskbar.CheckState = 1
+        chkDisableLanguageBarFromTaskbar.CheckState = System.Windows.Forms.CheckState.Checked
     End Sub
 #End Region
 
@@ -243,67 +241,67 @@ Partial Friend Class frmRegTweakage
         ' There are sixteen boxes here, each covered once by the hive handlers: 12 HKLM + 2 HKCR +
         ' 2 HKCU = 16. A new option follows the same rule as on the Start Menu tab: add it here,
         ' in UnCheckAll and in one hive handler.
-        chkSortMYComputerAboveMYDocumentsOnDesktop.CheckState = 1
-        chkDisableDesktopCleanupWizard.CheckState = 1
-        chkRemoveShotcutToInNewShorcuts.CheckState = 1
-        chkRemoveArrowsFromShortcuts.CheckState = 1
-        chkPutMYComputerShortcutOnDesktop.CheckState = 1
-        chkPutMYNetworkPlacesShortcutOnDesktop.CheckState = 1
-        chkPutMYDocumentsShortcutOnDesktop.CheckState = 1
-        chkPutPrintersShortcutOnDesktop.CheckState = 1
-        chkPutControlPanelShortcutOnDesktop.CheckState = 1
-        chkPutScheduledTasksShortcutOnDesktop.CheckState = 1
-        chkPutOutlookInboxShortcutOnDesktop.CheckState = 1
-        chkPutMSNShortcutOnDesktop.CheckState = 1
-        chkPutAOLShortcutOnDesktop.CheckState = 1
-        chkPutDialupShortcutOnDesktop.CheckState = 1
-        chkPutMYBluetoothPlacesShortcutOnDesktop.CheckState = 1
-        chkShowWindowsVersionOnDesktop.CheckState = 1
+        chkSortMYComputerAboveMYDocumentsOnDesktop.CheckState = System.Windows.Forms.CheckState.Checked
+        chkDisableDesktopCleanupWizard.CheckState = System.Windows.Forms.CheckState.Checked
+        chkRemoveShotcutToInNewShorcuts.CheckState = System.Windows.Forms.CheckState.Checked
+        chkRemoveArrowsFromShortcuts.CheckState = System.Windows.Forms.CheckState.Checked
+        chkPutMYComputerShortcutOnDesktop.CheckState = System.Windows.Forms.CheckState.Checked
+        chkPutMYNetworkPlacesShortcutOnDesktop.CheckState = System.Windows.Forms.CheckState.Checked
+        chkPutMYDocumentsShortcutOnDesktop.CheckState = System.Windows.Forms.CheckState.Checked
+        chkPutPrintersShortcutOnDesktop.CheckState = System.Windows.Forms.CheckState.Checked
+        chkPutControlPanelShortcutOnDesktop.CheckState = System.Windows.Forms.CheckState.Checked
+        chkPutScheduledTasksShortcutOnDesktop.CheckState = System.Windows.Forms.CheckState.Checked
+        chkPutOutlookInboxShortcutOnDesktop.CheckState = System.Windows.Forms.CheckState.Checked
+        chkPutMSNShortcutOnDesktop.CheckState = System.Windows.Forms.CheckState.Checked
+        chkPutAOLShortcutOnDesktop.CheckState = System.Windows.Forms.CheckState.Checked
+        chkPutDialupShortcutOnDesktop.CheckState = System.Windows.Forms.CheckState.Checked
+        chkPutMYBluetoothPlacesShortcutOnDesktop.CheckState = System.Windows.Forms.CheckState.Checked
+        chkShowWindowsVersionOnDesktop.CheckState = System.Windows.Forms.CheckState.Checked
     End Sub
     Private Sub imgDesktopUnCheckAll_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) _
     Handles imgDesktopUnCheckAll.Click
-        ' This mirrors CheckAll box for box, setting 0 (Unchecked) instead of 1.
-        chkSortMYComputerAboveMYDocumentsOnDesktop.CheckState = 0
-        chkDisableDesktopCleanupWizard.CheckState = 0
-        chkRemoveShotcutToInNewShorcuts.CheckState = 0
-        chkRemoveArrowsFromShortcuts.CheckState = 0
-        chkPutMYComputerShortcutOnDesktop.CheckState = 0
-        chkPutMYNetworkPlacesShortcutOnDesktop.CheckState = 0
-        chkPutMYDocumentsShortcutOnDesktop.CheckState = 0
-        chkPutPrintersShortcutOnDesktop.CheckState = 0
-        chkPutControlPanelShortcutOnDesktop.CheckState = 0
-        chkPutScheduledTasksShortcutOnDesktop.CheckState = 0
-        chkPutOutlookInboxShortcutOnDesktop.CheckState = 0
-        chkPutMSNShortcutOnDesktop.CheckState = 0
-        chkPutAOLShortcutOnDesktop.CheckState = 0
-        chkPutDialupShortcutOnDesktop.CheckState = 0
-        chkPutMYBluetoothPlacesShortcutOnDesktop.CheckState = 0
-        chkShowWindowsVersionOnDesktop.CheckState = 0
+        ' This mirrors CheckAll box for box, setting Unchecked instead of Checked.
+        chkSortMYComputerAboveMYDocumentsOnDesktop.CheckState = System.Windows.Forms.CheckState.Unchecked
+        chkDisableDesktopCleanupWizard.CheckState = System.Windows.Forms.CheckState.Unchecked
+        chkRemoveShotcutToInNewShorcuts.CheckState = System.Windows.Forms.CheckState.Unchecked
+        chkRemoveArrowsFromShortcuts.CheckState = System.Windows.Forms.CheckState.Unchecked
+        chkPutMYComputerShortcutOnDesktop.CheckState = System.Windows.Forms.CheckState.Unchecked
+        chkPutMYNetworkPlacesShortcutOnDesktop.CheckState = System.Windows.Forms.CheckState.Unchecked
+        chkPutMYDocumentsShortcutOnDesktop.CheckState = System.Windows.Forms.CheckState.Unchecked
+        chkPutPrintersShortcutOnDesktop.CheckState = System.Windows.Forms.CheckState.Unchecked
+        chkPutControlPanelShortcutOnDesktop.CheckState = System.Windows.Forms.CheckState.Unchecked
+        chkPutScheduledTasksShortcutOnDesktop.CheckState = System.Windows.Forms.CheckState.Unchecked
+        chkPutOutlookInboxShortcutOnDesktop.CheckState = System.Windows.Forms.CheckState.Unchecked
+        chkPutMSNShortcutOnDesktop.CheckState = System.Windows.Forms.CheckState.Unchecked
+        chkPutAOLShortcutOnDesktop.CheckState = System.Windows.Forms.CheckState.Unchecked
+        chkPutDialupShortcutOnDesktop.CheckState = System.Windows.Forms.CheckState.Unchecked
+        chkPutMYBluetoothPlacesShortcutOnDesktop.CheckState = System.Windows.Forms.CheckState.Unchecked
+        chkShowWindowsVersionOnDesktop.CheckState = System.Windows.Forms.CheckState.Unchecked
     End Sub
     Private Sub imgDesktopCheckHKLM_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) _
     Handles imgDesktopCheckHKLM.Click
-        chkDisableDesktopCleanupWizard.CheckState = 1
-        chkPutMYComputerShortcutOnDesktop.CheckState = 1
-        chkPutMYNetworkPlacesShortcutOnDesktop.CheckState = 1
-        chkPutMYDocumentsShortcutOnDesktop.CheckState = 1
-        chkPutPrintersShortcutOnDesktop.CheckState = 1
-        chkPutControlPanelShortcutOnDesktop.CheckState = 1
-        chkPutScheduledTasksShortcutOnDesktop.CheckState = 1
-        chkPutOutlookInboxShortcutOnDesktop.CheckState = 1
-        chkPutMSNShortcutOnDesktop.CheckState = 1
-        chkPutAOLShortcutOnDesktop.CheckState = 1
-        chkPutDialupShortcutOnDesktop.CheckState = 1
-        chkPutMYBluetoothPlacesShortcutOnDesktop.CheckState = 1
+        chkDisableDesktopCleanupWizard.CheckState = System.Windows.Forms.CheckState.Checked
+        chkPutMYComputerShortcutOnDesktop.CheckState = System.Windows.Forms.CheckState.Checked
+        chkPutMYNetworkPlacesShortcutOnDesktop.CheckState = System.Windows.Forms.CheckState.Checked
+        chkPutMYDocumentsShortcutOnDesktop.CheckState = System.Windows.Forms.CheckState.Checked
+        chkPutPrintersShortcutOnDesktop.CheckState = System.Windows.Forms.CheckState.Checked
+        chkPutControlPanelShortcutOnDesktop.CheckState = System.Windows.Forms.CheckState.Checked
+        chkPutScheduledTasksShortcutOnDesktop.CheckState = System.Windows.Forms.CheckState.Checked
+        chkPutOutlookInboxShortcutOnDesktop.CheckState = System.Windows.Forms.CheckState.Checked
+        chkPutMSNShortcutOnDesktop.CheckState = System.Windows.Forms.CheckState.Checked
+        chkPutAOLShortcutOnDesktop.CheckState = System.Windows.Forms.CheckState.Checked
+        chkPutDialupShortcutOnDesktop.CheckState = System.Windows.Forms.CheckState.Checked
+        chkPutMYBluetoothPlacesShortcutOnDesktop.CheckState = System.Windows.Forms.CheckState.Checked
     End Sub
     Private Sub imgDesktopCheckHKCR_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) _
     Handles imgDesktopCheckHKCR.Click
-        chkSortMYComputerAboveMYDocumentsOnDesktop.CheckState = 1
-        chkRemoveArrowsFromShortcuts.CheckState = 1
+        chkSortMYComputerAboveMYDocumentsOnDesktop.CheckState = System.Windows.Forms.CheckState.Checked
+        chkRemoveArrowsFromShortcuts.CheckState = System.Windows.Forms.CheckState.Checked
     End Sub
     Private Sub imgDesktopCheckHKCU_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) _
     Handles imgDesktopCheckHKCU.Click
-        chkRemoveShotcutToInNewShorcuts.CheckState = 1
-        chkShowWindowsVersionOnDesktop.CheckState = 1
+        chkRemoveShotcutToInNewShorcuts.CheckState = System.Windows.Forms.CheckState.Checked
+        chkShowWindowsVersionOnDesktop.CheckState = System.Windows.Forms.CheckState.Checked
     End Sub
     Private Sub imgDesktop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgDesktop.Click
         ' The panel is shown only after Tabs() has run, the same order as the other panel
@@ -400,11 +398,11 @@ Partial Friend Class frmRegTweakage
     '            Clicks             For ImageBoxes for %Tabs% = Explorer2
     Private Sub imgExplorer2CheckHKCR_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) _
     Handles imgExplorer2CheckHKCR.Click
-        chkDisableWindowsPictureAndFaxViewer.CheckState = 1
+        chkDisableWindowsPictureAndFaxViewer.CheckState = System.Windows.Forms.CheckState.Checked
     End Sub
     Private Sub imgMenusCheckHKCU_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) _
     Handles imgMenusCheckHKCU.Click
-        chkRemoveToolbarsFromTaskbarRightClickMenu.CheckState = 1
+        chkRemoveToolbarsFromTaskbarRightClickMenu.CheckState = System.Windows.Forms.CheckState.Checked
     End Sub
 #End Region
 
