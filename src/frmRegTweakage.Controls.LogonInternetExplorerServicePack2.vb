@@ -1,5 +1,4 @@
 Imports Microsoft.Win32
-Imports Microsoft.VisualBasic.Compatibility.VB6
 
 Partial Friend Class frmRegTweakage
     Inherits System.Windows.Forms.Form

@@ -1,4 +1,3 @@
-Imports Microsoft.VisualBasic.Compatibility
 Partial Class frmRegTweakage
     Inherits System.Windows.Forms.Form
 

@@ -1,6 +1,5 @@
 Option Strict Off
 Option Explicit On
-Imports Microsoft.VisualBasic.Compatibility
 Partial Friend Class frmRegTweakage
 	Inherits System.Windows.Forms.Form
 #Region "Windows Form Designer generated code "
